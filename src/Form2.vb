@@ -67,11 +67,12 @@ Public Class Form2
                 End If
                 ListBox1.Items.Add("                                                          ")
                 intSeq = 0
-            End If
+            Else
 
-            ListBox1.Items.Add(" " & Format(intPmtYr, "000") & "       " & Format(dblRbntgIntb, "$00,000,000.00") & _
-                "       " & (Format(dblLoanPrinb, "$00,000,000.00")) & "       " & Format(dblLoanBalb, "$00,000,000.00") & "       " & _
-                Format(dblLnIntPdAccumb, "$00,000,000.00"))
+                ListBox1.Items.Add(" " & Format(intPmtYr, "000") & "       " & Format(dblRbntgIntb, "$00,000,000.00") & _
+                    "       " & (Format(dblLoanPrinb, "$00,000,000.00")) & "       " & Format(dblLoanBalb, "$00,000,000.00") & "       " & _
+                    Format(dblLnIntPdAccumb, "$00,000,000.00"))
+            End If
 
 
             intPmtYr = intPmtYr + 1

@@ -29,19 +29,20 @@ Public Class LoanTests
         Dim strPmt As String = Nothing
         Dim strRows As String() = Amortize("100000", "6", "2", strPmt)
         Assert.Equal("Monthly Pmt = $4,432.06", strPmt)
-        ' 24 payments and two year-end blocks of four rows.
-        Assert.Equal(32, strRows.Length)
+        ' 24 payments, each on one row, and two year-end blocks of three rows.
+        Assert.Equal(30, strRows.Length)
+        Assert.Single(strRows, Function(r) r.StartsWith(" 012 "))
         Assert.Contains(strRows, Function(r) r.Contains("End of Year 1 "))
         Assert.Contains(strRows, Function(r) r.Contains("End of Year 2- - - End of Term"))
-        Assert.Equal("$00,000,000.00", strRows.Last().Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)(3))
+        Assert.Equal("$00,000,000.00", strRows.Single(Function(r) r.StartsWith(" 024 ")).Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)(3))
     End Sub
 
     <Fact>
     Public Sub PartYearTermHasNoEndOfTerm()
         Dim strPmt As String = Nothing
         Dim strRows As String() = Amortize("100000", "6", "1.5", strPmt)
-        ' 18 payments and one year-end block of four rows.
-        Assert.Equal(22, strRows.Length)
+        ' 18 payments and one year-end block of three rows.
+        Assert.Equal(21, strRows.Length)
         Assert.Contains(strRows, Function(r) r.Contains("End of Year 1 "))
         Assert.DoesNotContain(strRows, Function(r) r.Contains("End of Term"))
     End Sub
