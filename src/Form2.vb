@@ -22,11 +22,11 @@ Public Class Form2
 
 
         Dim intSeq As Integer = 0
-        Dim dblLoanInt, dblRbntgIntb, dblLoanPrin, dblLoanPrinb, dblLoanBal, dblLoanBalb, dblLnIntPdAccum, dblLnIntPdAccumb As Double
+        Dim dblLoanInt, dblLoanIntb, dblLoanPrin, dblLoanPrinb, dblLoanBal, dblLoanBalb, dblLnIntPdAccum, dblLnIntPdAccumb As Double
         ' varInt is an annual percentage, so dividing by 1200 gives the monthly fraction; 6
         ' becomes 0.005.
         Dim dblMthIntRate As Double = (Form1.varInt / 1200)
-        Dim dblRbntgBal As Double = Form1.varLoanAmt
+        Dim dblRunningBal As Double = Form1.varLoanAmt
         Dim intPmtYr As Integer = 1
         Dim intPmtYrMult As Integer
         For I As Integer = 1 To Form1.varTerm * 12
@@ -36,15 +36,15 @@ Public Class Form2
             ' every twelfth payment, the one place it is used; payment 24 gives year 2.
             intPmtYrMult = intPmtYr / 12
 
-            dblLoanInt = (dblRbntgBal * dblMthIntRate)
-            dblRbntgIntb = Format(dblLoanInt, "C")
+            dblLoanInt = (dblRunningBal * dblMthIntRate)
+            dblLoanIntb = Format(dblLoanInt, "C")
             dblLoanPrin = (Form1.varPmt - dblLoanInt)
             dblLoanPrinb = Format(dblLoanPrin, "C")
-            dblLoanBal = (dblRbntgBal - dblLoanPrin)
+            dblLoanBal = (dblRunningBal - dblLoanPrin)
             dblLoanBalb = Format(dblLoanBal, "C")
             dblLnIntPdAccum = (dblLoanInt + dblLnIntPdAccum)
             dblLnIntPdAccumb = Format(dblLnIntPdAccum, "C")
-            dblRbntgBal = dblLoanBal
+            dblRunningBal = dblLoanBal
 
             ' A final balance below one gets its own format.
             If dblLoanBal < 1 Then
@@ -55,7 +55,7 @@ Public Class Form2
             ' the end of a year.
             If intSeq = 12 Then
 
-                ListBox1.Items.Add(" " & Format(intPmtYr, "000") & "       " & Format(dblRbntgIntb, "$00,000,000.00") & _
+                ListBox1.Items.Add(" " & Format(intPmtYr, "000") & "       " & Format(dblLoanIntb, "$00,000,000.00") & _
                 "       " & (Format(dblLoanPrinb, "$00,000,000.00")) & "       " & Format(dblLoanBalb, "$00,000,000.00") & "       " & _
                 Format(dblLnIntPdAccumb, "$00,000,000.00 "))
                 ListBox1.Items.Add("                                                          ")
@@ -69,7 +69,7 @@ Public Class Form2
                 intSeq = 0
             Else
 
-                ListBox1.Items.Add(" " & Format(intPmtYr, "000") & "       " & Format(dblRbntgIntb, "$00,000,000.00") & _
+                ListBox1.Items.Add(" " & Format(intPmtYr, "000") & "       " & Format(dblLoanIntb, "$00,000,000.00") & _
                     "       " & (Format(dblLoanPrinb, "$00,000,000.00")) & "       " & Format(dblLoanBalb, "$00,000,000.00") & "       " & _
                     Format(dblLnIntPdAccumb, "$00,000,000.00"))
             End If
