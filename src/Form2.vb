@@ -27,14 +27,14 @@ Public Class Form2
         ' becomes 0.005.
         Dim dblMthIntRate As Double = (Form1.varInt / 1200)
         Dim dblRunningBal As Double = Form1.varLoanAmt
-        Dim intPmtYr As Integer = 1
+        Dim intPmtNum As Integer = 1
         Dim intPmtYrMult As Integer
         For I As Integer = 1 To Form1.varTerm * 12
 
             intSeq = intSeq + 1
             ' The division yields a Double that is rounded into an Integer. It is exact only on
             ' every twelfth payment, the one place it is used; payment 24 gives year 2.
-            intPmtYrMult = intPmtYr / 12
+            intPmtYrMult = intPmtNum / 12
 
             dblLoanInt = (dblRunningBal * dblMthIntRate)
             dblLoanIntb = Format(dblLoanInt, "C")
@@ -55,7 +55,7 @@ Public Class Form2
             ' the end of a year.
             If intSeq = 12 Then
 
-                ListBox1.Items.Add(" " & Format(intPmtYr, "000") & "       " & Format(dblLoanIntb, "$00,000,000.00") & _
+                ListBox1.Items.Add(" " & Format(intPmtNum, "000") & "       " & Format(dblLoanIntb, "$00,000,000.00") & _
                 "       " & (Format(dblLoanPrinb, "$00,000,000.00")) & "       " & Format(dblLoanBalb, "$00,000,000.00") & "       " & _
                 Format(dblLnIntPdAccumb, "$00,000,000.00 "))
                 ListBox1.Items.Add("                                                          ")
@@ -69,13 +69,13 @@ Public Class Form2
                 intSeq = 0
             Else
 
-                ListBox1.Items.Add(" " & Format(intPmtYr, "000") & "       " & Format(dblLoanIntb, "$00,000,000.00") & _
+                ListBox1.Items.Add(" " & Format(intPmtNum, "000") & "       " & Format(dblLoanIntb, "$00,000,000.00") & _
                     "       " & (Format(dblLoanPrinb, "$00,000,000.00")) & "       " & Format(dblLoanBalb, "$00,000,000.00") & "       " & _
                     Format(dblLnIntPdAccumb, "$00,000,000.00"))
             End If
 
 
-            intPmtYr = intPmtYr + 1
+            intPmtNum = intPmtNum + 1
 
         Next I
 
